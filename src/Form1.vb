@@ -48,6 +48,7 @@ Public Class Form1
         ' File.Delete ignores a missing file, so names never written here cause no error.
         File.Delete("facesdata.bin")
         File.Delete("kitdata.bin")
+        File.Delete("update-of.bin")
         File.Delete("scoreboard.bin")
         File.Delete("thirduni.bin")
         File.Delete("datalast.bin")
